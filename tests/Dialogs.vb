@@ -14,9 +14,9 @@ Module Dialogs
     Sub Run(Of T As Form)(ByVal app As WindowsFormsApplicationBase, ByVal steps As Action(Of T))
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   timer.Stop()
-                                   steps(Application.OpenForms.OfType(Of T)().Single(Function(f) f.Visible))
-                               End Sub
+            timer.Stop()
+            steps(Application.OpenForms.OfType(Of T)().Single(Function(f) f.Visible))
+        End Sub
         timer.Start()
         app.Run(New String() {})
     End Sub
@@ -29,22 +29,22 @@ Module Dialogs
         Dim last As Form = Nothing
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   Dim top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                                   If top Is Nothing OrElse top Is last Then Return
-                                   last = top
-                                   Dim text As FieldInfo = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   said.Add(If(text Is Nothing, top.Name, CStr(text.GetValue(top))))
-                                   Dim reply As Action(Of Form) = If(said.Count <= replies.Length, replies(said.Count - 1), Sub(f) f.Close())
-                                   ' A reply that fails closes its window, so that a failing test ends.
-                                   top.BeginInvoke(New Action(Sub()
-                                                                  Try
-                                                                      reply(top)
-                                                                  Catch ex As Exception
-                                                                      said.Add(ex.Message)
-                                                                      top.Close()
-                                                                  End Try
-                                                              End Sub))
-                               End Sub
+            Dim top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+            If top Is Nothing OrElse top Is last Then Return
+            last = top
+            Dim text As FieldInfo = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            said.Add(If(text Is Nothing, top.Name, CStr(text.GetValue(top))))
+            Dim reply As Action(Of Form) = If(said.Count <= replies.Length, replies(said.Count - 1), Sub(f) f.Close())
+            ' A reply that fails closes its window, so that a failing test ends.
+            top.BeginInvoke(New Action(Sub()
+                Try
+                    reply(top)
+                Catch ex As Exception
+                    said.Add(ex.Message)
+                    top.Close()
+                End Try
+            End Sub))
+        End Sub
         timer.Start()
         Try
             action()

@@ -5,7 +5,7 @@ Imports Xunit
 Public Class QuataBexTests
     Inherits FormTests
 
-    ' The launcher's own folder, as the program finds it.
+    ' setup.exe in the launcher's own folder, as the program finds it: here, the test host's folder.
     Private ReadOnly setup As String = Path.Combine(Application.StartupPath, "setup.exe")
 
     Private Function Launcher() As frmMain
@@ -20,12 +20,12 @@ Public Class QuataBexTests
         Dim names As String() = Nothing
         Dim panel As Bitmap = Nothing
         Run(Of frmMain)(New QuataBex.My.MyApplication, Sub(f)
-                                                         shown = f
-                                                         names = f.Controls.Cast(Of Control)().Select(Function(c) c.Name).ToArray()
-                                                         panel = New Bitmap(f.PanelHead.Width, f.PanelHead.Height)
-                                                         f.PanelHead.DrawToBitmap(panel, New Rectangle(Point.Empty, panel.Size))
-                                                         Raise(f.picClose, "OnClick", EventArgs.Empty)
-                                                     End Sub)
+            shown = f
+            names = f.Controls.Cast(Of Control)().Select(Function(c) c.Name).ToArray()
+            panel = New Bitmap(f.PanelHead.Width, f.PanelHead.Height)
+            f.PanelHead.DrawToBitmap(panel, New Rectangle(Point.Empty, panel.Size))
+            Raise(f.picClose, "OnClick", EventArgs.Empty)
+        End Sub)
 
         Assert.Equal("TorraVel Installer", shown.Text)
         Assert.Equal({"LinkURL", "Label2", "btnHelp", "picClose", "btnStart", "PanelHead"}, names)

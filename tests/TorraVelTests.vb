@@ -35,22 +35,22 @@ Public Class TorraVelTests
     ' A reply to the password prompt: types the password and presses OK.
     Private Function Typed(ByVal password As String) As Action(Of Form)
         Return Sub(f)
-                   Dim prompt As frmPwd = CType(f, frmPwd)
-                   title = prompt.grpPwd.Text
-                   prompt.txtPwd.Text = password
-                   prompt.btnOK.PerformClick()
-               End Sub
+            Dim prompt As frmPwd = CType(f, frmPwd)
+            title = prompt.grpPwd.Text
+            prompt.txtPwd.Text = password
+            prompt.btnOK.PerformClick()
+        End Sub
     End Function
 
     ' A reply to the Change Password form: fills in its three boxes and presses OK.
     Private Function Change(ByVal old As String, ByVal [new] As String, ByVal confirm As String) As Action(Of Form)
         Return Sub(f)
-                   Dim form As frmPwdChange = CType(f, frmPwdChange)
-                   form.txtOld.Text = old
-                   form.txtNew.Text = [new]
-                   form.txtConfirm.Text = confirm
-                   form.btnOK.PerformClick()
-               End Sub
+            Dim form As frmPwdChange = CType(f, frmPwdChange)
+            form.txtOld.Text = old
+            form.txtNew.Text = [new]
+            form.txtConfirm.Text = confirm
+            form.btnOK.PerformClick()
+        End Sub
     End Function
 
     <Theory>
@@ -61,9 +61,9 @@ Public Class TorraVelTests
         Registry.SetValue(Usb, "Start", value, RegistryValueKind.DWord)
         Dim shown As String = Nothing
         Run(Of frmMain)(New TorraVel.My.MyApplication, Sub(f)
-                                                         shown = f.lblStatus.Text
-                                                         f.Dispose()
-                                                     End Sub)
+            shown = f.lblStatus.Text
+            f.Dispose()
+        End Sub)
         Assert.Equal(status, shown)
     End Sub
 
@@ -148,15 +148,15 @@ Public Class TorraVelTests
         Registry.SetValue(Usb, "Start", 3, RegistryValueKind.DWord)
         Dim said As New List(Of String)
         Dim stayed As Boolean
-        Dim main As frmMain = Nothing
+        Dim shown As frmMain = Nothing
         Run(Of frmMain)(New TorraVel.My.MyApplication, Sub(f)
-                                                         main = f
-                                                         said.AddRange(Answer(Sub() Raise(f.picClose, "OnClick", EventArgs.Empty), Press("Cancel")))
-                                                         stayed = f.Visible
-                                                         said.AddRange(Answer(AddressOf f.mnuExitExit.PerformClick, Press("OK")))
-                                                     End Sub)
+            shown = f
+            said.AddRange(Answer(Sub() Raise(f.picClose, "OnClick", EventArgs.Empty), Press("Cancel")))
+            stayed = f.Visible
+            said.AddRange(Answer(AddressOf f.mnuExitExit.PerformClick, Press("OK")))
+        End Sub)
         Assert.Equal({"Sure to exit?", "Sure to exit?"}, said)
         Assert.True(stayed)
-        Assert.False(main.Visible)
+        Assert.False(shown.Visible)
     End Sub
 End Class
