@@ -15,7 +15,7 @@ Public Class QuataBexTests
     End Function
 
     <Fact>
-    Public Sub OpensFromItsStartAndClosesByThePicture()
+    Public Sub OpensFromItsStart()
         Dim shown As frmMain = Nothing
         Dim names As String() = Nothing
         Dim panel As Bitmap = Nothing
@@ -24,7 +24,7 @@ Public Class QuataBexTests
             names = f.Controls.Cast(Of Control)().Select(Function(c) c.Name).ToArray()
             panel = New Bitmap(f.PanelHead.Width, f.PanelHead.Height)
             f.PanelHead.DrawToBitmap(panel, New Rectangle(Point.Empty, panel.Size))
-            Raise(f.picClose, "OnClick", EventArgs.Empty)
+            f.Close()
         End Sub)
 
         Assert.Equal("TorraVel Installer", shown.Text)
@@ -32,7 +32,13 @@ Public Class QuataBexTests
         ' The side panel fades from black at the left to maroon at the right.
         Assert.InRange(panel.GetPixel(1, 10).R, 0, 8)
         Assert.InRange(panel.GetPixel(panel.Width - 2, 10).R, 120, 128)
-        Assert.True(shown.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub TheClosePictureClosesTheLauncher()
+        Dim f As frmMain = Launcher()
+        Raise(f.picClose, "OnClick", EventArgs.Empty)
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>
