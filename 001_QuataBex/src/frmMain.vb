@@ -7,7 +7,7 @@ Public Class frmMain
         ' the right.
         Dim b As System.Drawing.Drawing2D.LinearGradientBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, PanelHead.Width, PanelHead.Height), FirstGradientColor, SecondGradientColor, 1.0F, False)
         e.Graphics.FillRectangle(b, New Rectangle(1, 0, PanelHead.Width - 1, PanelHead.Height - 1))
-        e.Dispose()
+        b.Dispose()
     End Sub
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Try
@@ -18,7 +18,8 @@ Public Class frmMain
 
             ' The file is started through the shell, so it opens in whatever program is registered
             ' for its type.
-            Dim chm As System.Diagnostics.Process = System.Diagnostics.Process.Start(myFile)
+            Using chm As System.Diagnostics.Process = System.Diagnostics.Process.Start(myFile)
+            End Using
 
         Catch exception As Exception
             ' The Catch fills in the VB Err object from the caught exception, so the number and

@@ -45,7 +45,7 @@ Public Class frmMain
         ' The 1-degree angle gives an almost horizontal fade from the first colour to the second.
         Dim LinearBrush As New Drawing2D.LinearGradientBrush(Rect, FirstGradientColor, SecondGradientColor, 1.0F, False)
         e.Graphics.FillRectangle(LinearBrush, New Rectangle(1, 0, PanelHead.Width - 1, PanelHead.Height - 1))
-        e.Dispose()
+        LinearBrush.Dispose()
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -143,7 +143,8 @@ Public Class frmMain
             prog = Application.StartupPath
             prog = prog & "\TorraVel.chm"
 
-            Dim Shell As System.Diagnostics.Process = System.Diagnostics.Process.Start(prog)
+            Using Shell As System.Diagnostics.Process = System.Diagnostics.Process.Start(prog)
+            End Using
         Catch ex As Exception
             MsgBox(Err.Number & ":" & Err.Description)
         End Try
