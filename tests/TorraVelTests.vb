@@ -87,7 +87,7 @@ Public Class TorraVelTests
     <Fact>
     Public Sub ManageDisableUsbDisablesWithTheRightPassword()
         Dim f As frmMain = Main(3)
-        Assert.Equal({"frmPwd"}, Answer(AddressOf f.mnuManageEnable.PerformClick, Typed("secret")))
+        Assert.Equal({"frmPwd"}, Answer(AddressOf f.DisableUSBToolStripMenuItem.PerformClick, Typed("secret")))
         Assert.Equal("Disable USB", title)
         Assert.Equal(4, Start())
         Assert.Equal("Disabled", f.lblStatus.Text)

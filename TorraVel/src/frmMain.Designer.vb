@@ -39,7 +39,7 @@ Partial Class frmMain
         Me.btnHelp = New System.Windows.Forms.Button
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.mnuManage = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuManageEnable = New System.Windows.Forms.ToolStripMenuItem
+        Me.DisableUSBToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EnableUSBToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuPassword = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuPwdChange = New System.Windows.Forms.ToolStripMenuItem
@@ -211,16 +211,16 @@ Partial Class frmMain
         '
         'mnuManage
         '
-        Me.mnuManage.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuManageEnable, Me.EnableUSBToolStripMenuItem})
+        Me.mnuManage.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DisableUSBToolStripMenuItem, Me.EnableUSBToolStripMenuItem})
         Me.mnuManage.Name = "mnuManage"
         Me.mnuManage.Size = New System.Drawing.Size(86, 20)
         Me.mnuManage.Text = "Manage USB"
         '
-        'mnuManageEnable
+        'DisableUSBToolStripMenuItem
         '
-        Me.mnuManageEnable.Name = "mnuManageEnable"
-        Me.mnuManageEnable.Size = New System.Drawing.Size(136, 22)
-        Me.mnuManageEnable.Text = "Disable USB"
+        Me.DisableUSBToolStripMenuItem.Name = "DisableUSBToolStripMenuItem"
+        Me.DisableUSBToolStripMenuItem.Size = New System.Drawing.Size(136, 22)
+        Me.DisableUSBToolStripMenuItem.Text = "Disable USB"
         '
         'EnableUSBToolStripMenuItem
         '
@@ -335,7 +335,7 @@ Partial Class frmMain
     Friend WithEvents btnHelp As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuManage As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuManageEnable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DisableUSBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuPassword As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuPwdChange As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem

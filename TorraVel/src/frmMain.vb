@@ -171,7 +171,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub mnuManageEnable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuManageEnable.Click
+    Private Sub DisableUSBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisableUSBToolStripMenuItem.Click
         ' This menu item is captioned "Disable USB", so it selects the Disable radio before
         ' ReadCondition reads it.
         radDisable.Checked = True
