@@ -33,7 +33,7 @@ Public Class frmMain
             Dim myLocation As String = Application.StartupPath
             Dim myFile As String = myLocation + "\setup.exe"
 
-            Dim chm As System.Diagnostics.Process = System.Diagnostics.Process.Start(myFile)
+            System.Diagnostics.Process.Start(myFile)
 
         Catch exception As Exception
             MsgBox("Error No:" & Err.Number & ":" & Err.Description & vbCrLf & "Try to install manually", MsgBoxStyle.Critical)
